@@ -125,7 +125,7 @@ Public Class StandIn
     End Function
 
     Private Shared Function Fault(ByVal code As String, ByVal text As String) As XElement
-        Return New XElement(Soap + "Fault", New XElement("faultcode", "soap:" & code), New XElement("faultstring", text))
+        Return New XElement(Soap + "Fault", New XElement("faultcode", "soap:" & code), New XElement("faultstring", text), New XElement("detail"))
     End Function
 
     Private Shared Function Envelope(ByVal content As XElement) As String

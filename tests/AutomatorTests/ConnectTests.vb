@@ -2,12 +2,12 @@ Public Class ConnectTests
 
     <Fact>
     Public Sub SettingsDefaultIsTheServiceHostWithoutCredentials()
-        Dim maestro = Create(Of Automator.MaestroService.SiloFunctions)(Plain)
+        Dim maestro = Create(Of MaestroService.SiloFunctions)(Plain)
         Assert.Equal("http://service-host.example/service/SiloFunctions.asmx", maestro.Url)
         Assert.False(maestro.UseDefaultCredentials)
         maestro.Url = "http://localhost:8080/service/SiloFunctions.asmx"
         Assert.False(maestro.UseDefaultCredentials)
-        Dim report = Create(Of Automator.ReportService.SiloFunctions)(Plain)
+        Dim report = Create(Of ReportService.SiloFunctions)(Plain)
         Assert.Equal("http://service-host.example/Reporting/SiloFunctions.asmx", report.Url)
         Assert.False(report.UseDefaultCredentials)
         report.Url = "http://localhost:8080/Reporting/SiloFunctions.asmx"
@@ -16,7 +16,7 @@ Public Class ConnectTests
 
     <Fact>
     Public Sub MaestroLocalEndpointSendsCredentialsUntilItLeavesLocalhost()
-        Dim client = Create(Of Automator.MaestroService.SiloFunctions)(Caller)
+        Dim client = Create(Of MaestroService.SiloFunctions)(Caller)
         Assert.Equal("http://localhost:8080/service/SiloFunctions.asmx", client.Url)
         Assert.True(client.UseDefaultCredentials)
         client.Url = "http://localhost:9090/service/SiloFunctions.asmx"
@@ -29,7 +29,7 @@ Public Class ConnectTests
 
     <Fact>
     Public Sub ReportLocalEndpointSendsCredentialsUntilItLeavesLocalhost()
-        Dim client = Create(Of Automator.ReportService.SiloFunctions)(Caller)
+        Dim client = Create(Of ReportService.SiloFunctions)(Caller)
         Assert.Equal("http://localhost:8080/Reporting/SiloFunctions.asmx", client.Url)
         Assert.True(client.UseDefaultCredentials)
         client.Url = "http://localhost:1023/Reporting/SiloFunctions.asmx"
@@ -38,11 +38,11 @@ Public Class ConnectTests
 
     <Fact>
     Public Sub ExplicitCredentialsSurviveLeavingLocalhost()
-        Dim maestro = Create(Of Automator.MaestroService.SiloFunctions)(Caller)
+        Dim maestro = Create(Of MaestroService.SiloFunctions)(Caller)
         maestro.UseDefaultCredentials = True
         maestro.Url = "http://service-host.example/service/SiloFunctions.asmx"
         Assert.True(maestro.UseDefaultCredentials)
-        Dim report = Create(Of Automator.ReportService.SiloFunctions)(Caller)
+        Dim report = Create(Of ReportService.SiloFunctions)(Caller)
         report.UseDefaultCredentials = True
         report.Url = "http://service-host.example/Reporting/SiloFunctions.asmx"
         Assert.True(report.UseDefaultCredentials)
@@ -50,10 +50,10 @@ Public Class ConnectTests
 
     <Fact>
     Public Sub EmptyUrlDropsCredentialsBeforeItIsRefused()
-        Dim maestro = Create(Of Automator.MaestroService.SiloFunctions)(Caller)
+        Dim maestro = Create(Of MaestroService.SiloFunctions)(Caller)
         Assert.Throws(Of ArgumentNullException)(Sub() maestro.Url = Nothing)
         Assert.False(maestro.UseDefaultCredentials)
-        Dim report = Create(Of Automator.ReportService.SiloFunctions)(Caller)
+        Dim report = Create(Of ReportService.SiloFunctions)(Caller)
         Assert.Throws(Of ArgumentNullException)(Sub() report.Url = Nothing)
         Assert.False(report.UseDefaultCredentials)
     End Sub
