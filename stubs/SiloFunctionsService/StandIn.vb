@@ -52,24 +52,28 @@ Public Class StandIn
     End Sub
 
     Private Sub Serve(ByVal context As HttpListenerContext)
-        Dim path As String = context.Request.Url.AbsolutePath
-        Dim operation As String = "-"
-        Dim status As Integer = 404
-        Dim reply As String = Nothing
-        If context.Request.HttpMethod = "POST" AndAlso Paths.Contains(path) Then
-            Using reader As New IO.StreamReader(context.Request.InputStream, Text.Encoding.UTF8)
-                reply = Answer(reader.ReadToEnd(), operation, status)
-            End Using
-        End If
-        Console.WriteLine("{0} {1}", path, operation)
-        context.Response.StatusCode = status
-        If reply IsNot Nothing Then
-            Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(reply)
-            context.Response.ContentType = "text/xml; charset=utf-8"
-            context.Response.ContentLength64 = bytes.Length
-            context.Response.OutputStream.Write(bytes, 0, bytes.Length)
-        End If
-        context.Response.Close()
+        Try
+            Dim path As String = context.Request.Url.AbsolutePath
+            Dim operation As String = "-"
+            Dim status As Integer = 404
+            Dim reply As String = Nothing
+            If context.Request.HttpMethod = "POST" AndAlso Paths.Contains(path) Then
+                Using reader As New IO.StreamReader(context.Request.InputStream, Text.Encoding.UTF8)
+                    reply = Answer(reader.ReadToEnd(), operation, status)
+                End Using
+            End If
+            Console.WriteLine("{0} {1}", path, operation)
+            context.Response.StatusCode = status
+            If reply IsNot Nothing Then
+                Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(reply)
+                context.Response.ContentType = "text/xml; charset=utf-8"
+                context.Response.ContentLength64 = bytes.Length
+                context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+            End If
+            context.Response.Close()
+        Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is HttpListenerException
+            context.Response.Abort()
+        End Try
     End Sub
 
     Public Shared Function Answer(ByVal request As String, ByRef operation As String, ByRef status As Integer) As String
