@@ -103,6 +103,10 @@ Public Class StandIn
         Results.TryGetValue(operation, kind)
         Select Case kind
             Case "Integer"
+                If Not (Fix(sum) >= Integer.MinValue AndAlso Fix(sum) <= Integer.MaxValue) Then
+                    status = 500
+                    Return Envelope(Fault("Client", "The sum of the parameters is outside the range of an Integer result"))
+                End If
                 response.Add(New XElement(result, CInt(Fix(sum))))
             Case "Double"
                 response.Add(New XElement(result, sum))
