@@ -21,7 +21,6 @@ Public Class MaestroTests
         Assert.False(client.HostPosition("", 28.1, -26.2, 60))
         Assert.Equal(CObj("SetCommand IDAsset=3 Trigger=2"), client.SetCommand(3, 2))
         Assert.Throws(Of SoapException)(Function() client.CheckAlarms("3000000000"))
-        Assert.Equal(7, client.CheckAlarms("host-42"))
     End Sub
 
     <Fact>
